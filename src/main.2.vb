@@ -201,11 +201,11 @@ Partial Public Class main
     he.Text = "Place the mouse on the icon to help"
   End Sub
 
-  Private Sub main_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub main_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
     he.Text = "Place the mouse on the icon to help"
   End Sub
 
-  Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
     maintxt.Paste()
   End Sub
 
@@ -217,29 +217,29 @@ Partial Public Class main
     maintxt.Copy()
   End Sub
 
-  Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
     maintxt.SelectAll()
     maintxt.Copy()
   End Sub
 
-  Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
     maintxt.SelectionAlignment = HorizontalAlignment.Left
   End Sub
 
-  Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
     maintxt.SelectionAlignment = HorizontalAlignment.Center
   End Sub
 
-  Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
     maintxt.SelectionAlignment = HorizontalAlignment.Left
   End Sub
 
-  Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
     FontDialog1.ShowDialog()
     maintxt.SelectionFont = FontDialog1.Font
   End Sub
 
-  Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
 
     ' The new font is built from the box's base font, so the selection takes that face and size
     ' with Bold as its only style. Italic or underline already on the selection is dropped. The
@@ -248,21 +248,21 @@ Partial Public Class main
     maintxt.SelectionFont = myFont
   End Sub
 
-  Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
     Dim myFont As New Font(maintxt.Font, FontStyle.Italic)
     maintxt.SelectionFont = myFont
   End Sub
 
-  Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
     Dim myFont As New Font(maintxt.Font, FontStyle.Underline)
     maintxt.SelectionFont = myFont
   End Sub
 
-  Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
     col()
   End Sub
 
-  Private Sub prnDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+  Private Sub prnDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles prnDoc.PrintPage
 
     'get default text format and wordwrap object which prints single line of text
     Dim strFmt As New StringFormat
@@ -433,19 +433,19 @@ StringToPrint.Substring(0, charsFittedPerPage)
     End If
   End Sub
 
-  Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
     clex()
   End Sub
 
-  Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
     clez()
   End Sub
 
-  Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
     clev()
   End Sub
 
-  Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
     If MsgBox("Do you want to start a new project? ", vbExclamation + vbYesNo, "BrinoNo") = vbNo Then Exit Sub
     ' Each clear routine asks its own question, so a new project can prompt up to four times.
     ' Answering No skips only that group.
@@ -462,28 +462,28 @@ StringToPrint.Substring(0, charsFittedPerPage)
     dprotxt.Text = "-5"
   End Sub
 
-  Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
     Form3.ShowDialog()
   End Sub
 
-  Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
     Form3.ShowDialog()
   End Sub
 
-  Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
     clexpss()
   End Sub
 
-  Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
     clezpss()
   End Sub
 
-  Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
     clevpss()
   End Sub
 
 
-  Private Sub x0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub x0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xx0.TextChanged
 
     ' Each box holds exactly one digit. A valid digit moves focus to the next box. Anything else,
     ' including two characters, is cleared. That clearing re-enters this handler with "", which
@@ -519,7 +519,7 @@ StringToPrint.Substring(0, charsFittedPerPage)
     End Select
   End Sub
 
-  Private Sub x1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub x1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xx1.TextChanged
     Select Case xx1.Text
       Case "0"
         xx2.Focus()
@@ -550,7 +550,7 @@ StringToPrint.Substring(0, charsFittedPerPage)
     End Select
   End Sub
 
-  Private Sub x2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub x2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xx2.TextChanged
     Select Case xx2.Text
       Case "0"
         xx3.Focus()
@@ -581,7 +581,7 @@ StringToPrint.Substring(0, charsFittedPerPage)
     End Select
   End Sub
 
-  Private Sub x3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub x3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xx3.TextChanged
     Select Case xx3.Text
       Case "0"
         xx4.Focus()

@@ -13,7 +13,7 @@ Partial Public Class main
     ''' box, empty text does nothing, and anything else warns, refocuses and clears. When the chain
     ''' order changes, each handler's next-box target must change with it.
     ''' </summary>
-    Private Sub x4_TextChanged(sender As Object, e As EventArgs)
+    Private Sub x4_TextChanged(sender As Object, e As EventArgs) Handles xx4.TextChanged
         Dim y As String = xx4.Text
         ' The whole text is matched exactly. Typing a second digit into a filled box gives "55",
         ' which falls to Case Else and clears the first digit too. A pasted string, a space or a
@@ -56,7 +56,7 @@ Partial Public Class main
                 xx4.Text = ""
         End Select
     End Sub
-    Private Sub x5_TextChanged(sender As Object, e As EventArgs)
+    Private Sub x5_TextChanged(sender As Object, e As EventArgs) Handles xx5.TextChanged
         Dim y As String = xx5.Text
         Select Case y
             Case "0"
@@ -89,7 +89,7 @@ Partial Public Class main
         End Select
 
     End Sub
-    Private Sub x6_TextChanged(sender As Object, e As EventArgs)
+    Private Sub x6_TextChanged(sender As Object, e As EventArgs) Handles xx6.TextChanged
         Dim y As String = xx6.Text
         Select Case y
             Case "0"
@@ -121,7 +121,7 @@ Partial Public Class main
         End Select
 
     End Sub
-    Private Sub x7_TextChanged(sender As Object, e As EventArgs)
+    Private Sub x7_TextChanged(sender As Object, e As EventArgs) Handles xx7.TextChanged
         Dim y As String = xx7.Text
         Select Case y
             Case "0"
@@ -153,7 +153,7 @@ Partial Public Class main
         End Select
 
     End Sub
-    Private Sub x8_TextChanged(sender As Object, e As EventArgs)
+    Private Sub x8_TextChanged(sender As Object, e As EventArgs) Handles xx8.TextChanged
         Dim y As String = xx8.Text
         Select Case y
             Case "0"
@@ -189,7 +189,7 @@ Partial Public Class main
     ''' <summary>
     ''' xx9 hands focus to zz0, joining the xx boxes to the zz boxes.
     ''' </summary>
-    Private Sub x9_TextChanged(sender As Object, e As EventArgs)
+    Private Sub x9_TextChanged(sender As Object, e As EventArgs) Handles xx9.TextChanged
         Dim y As String = xx9.Text
         Select Case y
             Case "0"
