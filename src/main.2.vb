@@ -144,12 +144,13 @@ Partial Public Class main
         ' The box is cleared before reading. If reading fails partway, it holds only the lines
         ' read so far, and the error goes only to the console.
         maintxt.Text = ""
-        ' ReadLine drops line endings and each line is rejoined with LF alone. A CRLF file
-        ' therefore loads with LF endings, and the last line always gains a trailing LF.
+        ' ReadLine drops line endings and the lines are rejoined with LF alone. A CRLF file
+        ' therefore loads with LF endings, and no LF follows the last line.
         Dim str As String = reader.ReadLine()
         Do Until str Is Nothing
-          maintxt.Text &= str & vbLf
+          maintxt.Text &= str
           str = reader.ReadLine()
+          If str IsNot Nothing Then maintxt.Text &= vbLf
         Loop
         reader.Close()
       End If
@@ -231,12 +232,13 @@ Partial Public Class main
   End Sub
 
   Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
-    maintxt.SelectionAlignment = HorizontalAlignment.Left
+    maintxt.SelectionAlignment = HorizontalAlignment.Right
   End Sub
 
   Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
-    FontDialog1.ShowDialog()
-    maintxt.SelectionFont = FontDialog1.Font
+    If FontDialog1.ShowDialog() = DialogResult.OK Then
+      maintxt.SelectionFont = FontDialog1.Font
+    End If
   End Sub
 
   Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click

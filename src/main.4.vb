@@ -178,10 +178,10 @@ Partial Public Class main
         maintxt.SelectionFont = FontBold
     End Sub
     Private Sub MoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoreToolStripMenuItem.Click
-        ' The dialog result is not checked, so Cancel still applies FontDialog1.Font, which holds
-        ' the last chosen font or the dialog default.
-        FontDialog1.ShowDialog()
-        maintxt.SelectionFont = FontDialog1.Font
+        ' The font is applied only on OK, as col() does with its colour.
+        If FontDialog1.ShowDialog() = DialogResult.OK Then
+            maintxt.SelectionFont = FontDialog1.Font
+        End If
     End Sub
 
     Private Sub ColorFontsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorFontsToolStripMenuItem.Click
@@ -247,12 +247,12 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
-    ''' Same behaviour as MoreToolStripMenuItem. The dialog result is not checked here either.
+    ''' Same behaviour as MoreToolStripMenuItem: the font is applied only on OK.
     ''' </summary>
     Private Sub TypeFontsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TypeFontsToolStripMenuItem.Click
-        FontDialog1.ShowDialog()
-        maintxt.SelectionFont = FontDialog1.Font
-
+        If FontDialog1.ShowDialog() = DialogResult.OK Then
+            maintxt.SelectionFont = FontDialog1.Font
+        End If
     End Sub
 
    
