@@ -116,12 +116,8 @@ Partial Public Class main
     End If
     '--------
     maintxt.Text = brinono(maintxt.Text, " ", "")
-    ' Copy acts on maintxt's selection and goes through the system clipboard, replacing whatever
-    ' the user had copied. Paste then inserts at patxt's caret. The next line sets maintxt to all
-    ' of patxt's text, not only the pasted part.
-    maintxt.Copy()
-    patxt.Paste()
-    maintxt.Text = patxt.Text
+    ' patxt keeps the code, which dec() puts back on an error.
+    patxt.Text = maintxt.Text
     '-------
     decboot()
   End Sub
