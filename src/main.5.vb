@@ -106,12 +106,7 @@ Partial Public Class main
     ''' Matrix 2: 120 pairs of characters 192-203 and 204-213.
     ''' </summary>
     Sub loadlist2()
-        ListBox2.Items.Clear()
-        For p As Integer = 0 To 11
-            For q As Integer = 0 To 9
-                ListBox2.Items.Add(ChrW(192 + p) & ChrW(204 + q))
-            Next
-        Next
+        loadpairs(ListBox2, 192, 204)
     End Sub
 
     ''' <summary>
@@ -128,10 +123,18 @@ Partial Public Class main
     ''' Matrix 4: 120 pairs "Aa" to "Lj", the letters that the code is written in.
     ''' </summary>
     Sub loadlist4()
-        ListBox4.Items.Clear()
+        loadpairs(ListBox4, 65, 97)
+    End Sub
+
+    ''' <summary>
+    ''' Fills a matrix list with the 120 pairs of one of 12 characters from first on and one of 10
+    ''' characters from second on.
+    ''' </summary>
+    Private Sub loadpairs(list As ListBox, first As Integer, second As Integer)
+        list.Items.Clear()
         For p As Integer = 0 To 11
             For q As Integer = 0 To 9
-                ListBox4.Items.Add(Chr(65 + p) & Chr(97 + q))
+                list.Items.Add(ChrW(first + p) & ChrW(second + q))
             Next
         Next
     End Sub

@@ -16,18 +16,18 @@ Public Class EngineTests
     End Sub
 
     Private Shared Function Encrypt(ui As Ui, message As String) As String
-        ui.Answer()
-        ui.Window.maintxt.Text = message
-        ui.Window.encbot.PerformClick()
-        ui.Finish(ui.Window.eprotxt, ui.Window.entim)
-        Return ui.Window.maintxt.Text
+        Return Run(ui, message, ui.Window.encbot, ui.Window.eprotxt, ui.Window.entim)
     End Function
 
     Private Shared Function Decrypt(ui As Ui, code As String) As String
+        Return Run(ui, code, ui.Window.debot, ui.Window.dprotxt, ui.Window.detim)
+    End Function
+
+    Private Shared Function Run(ui As Ui, text As String, button As Button, stepBox As TextBox, timer As Timer) As String
         ui.Answer()
-        ui.Window.maintxt.Text = code
-        ui.Window.debot.PerformClick()
-        ui.Finish(ui.Window.dprotxt, ui.Window.detim)
+        ui.Window.maintxt.Text = text
+        button.PerformClick()
+        ui.Finish(stepBox, timer)
         Return ui.Window.maintxt.Text
     End Function
 
