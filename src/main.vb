@@ -605,7 +605,11 @@ Partial Public Class main
 
         Exit Sub
 A:
+        detim.Enabled = False
         maintxt.Text = patxt.Text
+        enaa()
+        debot.Enabled = True
+        hidepro()
 
         MsgBox("Error in the key digital or digital fingerprint or digital signature or tampering with the code letter")
 
