@@ -138,7 +138,7 @@ Partial Public Class main
         Dim reader As StreamReader = New StreamReader(fs)
         reader.BaseStream.Seek(0, SeekOrigin.Begin)
         ' The box is cleared before reading. If reading fails partway, it holds only the lines
-        ' read so far, and the error goes only to the console.
+        ' read so far, and the error is shown in a message box.
         maintxt.Text = ""
         ' ReadLine drops line endings and the lines are rejoined with LF alone. A CRLF file
         ' therefore loads with LF endings, and no LF follows the last line.
@@ -151,7 +151,7 @@ Partial Public Class main
         reader.Close()
       End If
     Catch ex As Exception
-      Console.WriteLine(ex.Message.ToString)
+      MsgBox(ex.Message.ToString)
     End Try
   End Sub
 
