@@ -169,6 +169,7 @@ Partial Public Class main
         writer.Close()
       End If
     Catch ex As Exception
+      MsgBox(ex.Message.ToString)
     End Try
   End Sub
 

@@ -58,6 +58,11 @@ Public Class WindowTests
             ui.Answer("Open")
             m.Button2.PerformClick()
             Assert.Equal("first line" & vbLf & "second line", m.maintxt.Text)
+
+            m.saveFileDialog1.FileName = "/proc/brinono-save.txt"
+            ui.Answer("Save")
+            m.Button3.PerformClick()
+            Assert.Equal(2, ui.Seen.Count)
         End Using
         IO.File.Delete(path)
     End Sub
