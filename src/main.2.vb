@@ -50,7 +50,7 @@ Partial Public Class main
     '----------------------------------------------------------------------
     chk = maintxt.Text = "" Or sslen < 6
     If chk = True Then
-      MsgBox("Enter Message / Symbols or Can not encrypt a message is less than 5 characters")
+      MsgBox("Enter Message / Symbols or Can not encrypt a message is less than 6 characters")
       Exit Sub
     End If
     chk = mstr > 15

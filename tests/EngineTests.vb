@@ -71,7 +71,7 @@ Public Class EngineTests
     <InlineData("encbot", "", "12345", "67890", "Hello World!", "Enter key digital")>
     <InlineData("encbot", "1234567890", "1234", "67890", "Hello World!", "Enter Digital Fingerprint")>
     <InlineData("encbot", "1234567890", "12345", "6789", "Hello World!", "Enter Signature")>
-    <InlineData("encbot", "1234567890", "12345", "67890", "Hello", "Enter Message / Symbols or Can not encrypt a message is less than 5 characters")>
+    <InlineData("encbot", "1234567890", "12345", "67890", "Hello", "Enter Message / Symbols or Can not encrypt a message is less than 6 characters")>
     <InlineData("encbot", "1234567890", "12345", "67890", "Sixteen letters!", "can't encrypt more than 15 characters,,, this program is limited capacity")>
     <InlineData("debot", "123456789", "12345", "67890", "AaBb", "Enter key digital")>
     <InlineData("debot", "1234567890", "12345", "67890", "", "Enter Message / Symbols")>
