@@ -33,11 +33,11 @@ Partial Class main
         Me.Button28 = New System.Windows.Forms.Button()
         Me.maintxt = New System.Windows.Forms.RichTextBox()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.SadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PasteToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CutToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CopyAllToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FontsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrintToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.FormatToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.TypeFontsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.BoldToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -274,25 +274,25 @@ Partial Class main
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SadToolStripMenuItem, Me.SaToolStripMenuItem, Me.CopyToolStripMenuItem1, Me.CopyAllToolStripMenuItem1, Me.FontsToolStripMenuItem, Me.FormatToolStripMenuItem1, Me.AboutToolStripMenuItem1})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PasteToolStripMenuItem1, Me.CutToolStripMenuItem1, Me.CopyToolStripMenuItem1, Me.CopyAllToolStripMenuItem1, Me.PrintToolStripMenuItem1, Me.FormatToolStripMenuItem1, Me.AboutToolStripMenuItem1})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.ShowCheckMargin = True
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(143, 158)
         Me.ContextMenuStrip1.Text = "BrinoNo Menu"
         '
-        'SadToolStripMenuItem
+        'PasteToolStripMenuItem1
         '
-        Me.SadToolStripMenuItem.Image = My.Resources.Resources.pas
-        Me.SadToolStripMenuItem.Name = "SadToolStripMenuItem"
-        Me.SadToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
-        Me.SadToolStripMenuItem.Text = " Paste"
+        Me.PasteToolStripMenuItem1.Image = My.Resources.Resources.pas
+        Me.PasteToolStripMenuItem1.Name = "PasteToolStripMenuItem1"
+        Me.PasteToolStripMenuItem1.Size = New System.Drawing.Size(142, 22)
+        Me.PasteToolStripMenuItem1.Text = " Paste"
         '
-        'SaToolStripMenuItem
+        'CutToolStripMenuItem1
         '
-        Me.SaToolStripMenuItem.Image = My.Resources.Resources.cut
-        Me.SaToolStripMenuItem.Name = "SaToolStripMenuItem"
-        Me.SaToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
-        Me.SaToolStripMenuItem.Text = " Cut"
+        Me.CutToolStripMenuItem1.Image = My.Resources.Resources.cut
+        Me.CutToolStripMenuItem1.Name = "CutToolStripMenuItem1"
+        Me.CutToolStripMenuItem1.Size = New System.Drawing.Size(142, 22)
+        Me.CutToolStripMenuItem1.Text = " Cut"
         '
         'CopyToolStripMenuItem1
         '
@@ -308,12 +308,12 @@ Partial Class main
         Me.CopyAllToolStripMenuItem1.Size = New System.Drawing.Size(142, 22)
         Me.CopyAllToolStripMenuItem1.Text = " Copy all"
         '
-        'FontsToolStripMenuItem
+        'PrintToolStripMenuItem1
         '
-        Me.FontsToolStripMenuItem.Image = My.Resources.Resources.po
-        Me.FontsToolStripMenuItem.Name = "FontsToolStripMenuItem"
-        Me.FontsToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
-        Me.FontsToolStripMenuItem.Text = " Print"
+        Me.PrintToolStripMenuItem1.Image = My.Resources.Resources.po
+        Me.PrintToolStripMenuItem1.Name = "PrintToolStripMenuItem1"
+        Me.PrintToolStripMenuItem1.Size = New System.Drawing.Size(142, 22)
+        Me.PrintToolStripMenuItem1.Text = " Print"
         '
         'FormatToolStripMenuItem1
         '
@@ -1574,8 +1574,8 @@ Partial Class main
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox

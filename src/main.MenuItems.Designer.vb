@@ -30,7 +30,7 @@ Partial Class main
     Friend WithEvents ContactMeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyAllToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FontsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FormatToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TypeFontsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColorFontsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

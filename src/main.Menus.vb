@@ -136,11 +136,11 @@ Partial Public Class main
 
     End Sub
 
-    Private Sub SadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SadToolStripMenuItem.Click
+    Private Sub PasteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem1.Click
         maintxt.Paste()
     End Sub
 
-    Private Sub SaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaToolStripMenuItem.Click
+    Private Sub CutToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem1.Click
         maintxt.Cut()
     End Sub
 
@@ -156,7 +156,7 @@ Partial Public Class main
     ''' <summary>
     ''' This item prints, the same as PrintToolStripMenuItem.
     ''' </summary>
-    Private Sub FontsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontsToolStripMenuItem.Click
+    Private Sub PrintToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem1.Click
         ' StringToPrint is taken from maintxt before Print starts, so the printed text is the
         ' message as it stood at the click.
         StringToPrint = maintxt.Text
@@ -174,8 +174,8 @@ Partial Public Class main
 
     Private Sub UnderlineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnderlineToolStripMenuItem.Click
         ' As with Bold, the selection gets the base font with Underline as its only style.
-        Dim FontBold As Font = New Font(maintxt.Font, FontStyle.Underline)
-        maintxt.SelectionFont = FontBold
+        Dim FontUnderline As Font = New Font(maintxt.Font, FontStyle.Underline)
+        maintxt.SelectionFont = FontUnderline
     End Sub
     Private Sub MoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoreToolStripMenuItem.Click
         ' The font is applied only on OK, as col() does with its colour.

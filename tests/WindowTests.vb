@@ -98,7 +98,7 @@ Public Class WindowTests
             m.maintxt.Text = "short"
             m.PrintToolStripMenuItem.PerformClick()
             Assert.Single(preview.GetPreviewPageInfo())
-            m.FontsToolStripMenuItem.PerformClick()
+            m.PrintToolStripMenuItem1.PerformClick()
             Assert.Single(preview.GetPreviewPageInfo())
         End Using
     End Sub
@@ -121,12 +121,12 @@ Public Class WindowTests
             Assert.Equal("oneone", text())
             Assert.Equal(" two", Clipboard.GetText())
             m.maintxt.Select(3, 0)
-            m.SadToolStripMenuItem.PerformClick()
+            m.PasteToolStripMenuItem1.PerformClick()
             Assert.Equal("one twoone", text())
             m.Button20.PerformClick()
             Assert.Equal("one twoone", Clipboard.GetText().Replace(vbLf, ""))
             m.maintxt.Select(0, 4)
-            m.SaToolStripMenuItem.PerformClick()
+            m.CutToolStripMenuItem1.PerformClick()
             Assert.Equal("twoone", text())
             m.SelectAllToolStripMenuItem.PerformClick()
             Assert.Equal(m.maintxt.TextLength, m.maintxt.SelectionLength)
