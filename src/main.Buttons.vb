@@ -22,8 +22,6 @@ Partial Public Class main
 
   Private Sub encbot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles encbot.Click
     '----------------------------------------------------------------------
-    Dim sslen As Single = Len(maintxt.Text)
-    Dim mstr As Integer = Len(maintxt.Text)
     Dim chk As Boolean
 
     ' Or evaluates every comparison, which is harmless here. The checks run in the order key,
@@ -48,12 +46,12 @@ Partial Public Class main
       Exit Sub
     End If
     '----------------------------------------------------------------------
-    chk = maintxt.Text = "" Or sslen < 6
+    chk = maintxt.Text = "" Or Len(maintxt.Text) < 6
     If chk = True Then
       MsgBox("Enter Message / Symbols or Can not encrypt a message is less than 6 characters")
       Exit Sub
     End If
-    chk = mstr > 15
+    chk = Len(maintxt.Text) > 15
     If chk = True Then
       MsgBox("can't encrypt more than 15 characters,,, this program is limited capacity")
       Exit Sub
@@ -151,7 +149,7 @@ Partial Public Class main
         reader.Close()
       End If
     Catch ex As Exception
-      MsgBox(ex.Message.ToString)
+      MsgBox(ex.Message)
     End Try
   End Sub
 
@@ -169,7 +167,7 @@ Partial Public Class main
         writer.Close()
       End If
     Catch ex As Exception
-      MsgBox(ex.Message.ToString)
+      MsgBox(ex.Message)
     End Try
   End Sub
 

@@ -14,11 +14,10 @@ Partial Public Class main
     ''' order changes, each handler's next-box target must change with it.
     ''' </summary>
     Private Sub x4_TextChanged(sender As Object, e As EventArgs) Handles xx4.TextChanged
-        Dim y As String = xx4.Text
         ' The whole text is matched exactly. Typing a second digit into a filled box gives "55",
         ' which falls to Case Else and clears the first digit too. A pasted string, a space or a
         ' non-ASCII digit also falls to Case Else.
-        Select Case y
+        Select Case xx4.Text
             Case "0"
                 xx5.Focus()
             Case "1"
@@ -57,8 +56,7 @@ Partial Public Class main
         End Select
     End Sub
     Private Sub x5_TextChanged(sender As Object, e As EventArgs) Handles xx5.TextChanged
-        Dim y As String = xx5.Text
-        Select Case y
+        Select Case xx5.Text
             Case "0"
                 xx6.Focus()
             Case "1"
@@ -90,8 +88,7 @@ Partial Public Class main
 
     End Sub
     Private Sub x6_TextChanged(sender As Object, e As EventArgs) Handles xx6.TextChanged
-        Dim y As String = xx6.Text
-        Select Case y
+        Select Case xx6.Text
             Case "0"
                 xx7.Focus()
             Case "1"
@@ -122,8 +119,7 @@ Partial Public Class main
 
     End Sub
     Private Sub x7_TextChanged(sender As Object, e As EventArgs) Handles xx7.TextChanged
-        Dim y As String = xx7.Text
-        Select Case y
+        Select Case xx7.Text
             Case "0"
                 xx8.Focus()
             Case "1"
@@ -154,8 +150,7 @@ Partial Public Class main
 
     End Sub
     Private Sub x8_TextChanged(sender As Object, e As EventArgs) Handles xx8.TextChanged
-        Dim y As String = xx8.Text
-        Select Case y
+        Select Case xx8.Text
             Case "0"
                 xx9.Focus()
             Case "1"
@@ -190,8 +185,7 @@ Partial Public Class main
     ''' xx9 hands focus to zz0, joining the xx boxes to the zz boxes.
     ''' </summary>
     Private Sub x9_TextChanged(sender As Object, e As EventArgs) Handles xx9.TextChanged
-        Dim y As String = xx9.Text
-        Select Case y
+        Select Case xx9.Text
             Case "0"
                 zz0.Focus()
             Case "1"
@@ -226,8 +220,7 @@ Partial Public Class main
     ''' This is the first box of the zz group. A digit here moves focus to zz1.
     ''' </summary>
     Private Sub z0_TextChanged(sender As Object, e As EventArgs) Handles zz0.TextChanged
-        Dim y As String = zz0.Text
-        Select Case y
+        Select Case zz0.Text
             Case "0"
                 zz1.Focus()
             Case "1"
@@ -258,8 +251,7 @@ Partial Public Class main
         End Select
     End Sub
     Private Sub z1_TextChanged(sender As Object, e As EventArgs) Handles zz1.TextChanged
-        Dim y As String = zz1.Text
-        Select Case y
+        Select Case zz1.Text
             Case "0"
                 zz2.Focus()
             Case "1"
@@ -290,8 +282,7 @@ Partial Public Class main
         End Select
     End Sub
     Private Sub z2_TextChanged(sender As Object, e As EventArgs) Handles zz2.TextChanged
-        Dim y As String = zz2.Text
-        Select Case y
+        Select Case zz2.Text
             Case "0"
                 zz3.Focus()
             Case "1"
@@ -322,8 +313,7 @@ Partial Public Class main
         End Select
     End Sub
     Private Sub z3_TextChanged(sender As Object, e As EventArgs) Handles zz3.TextChanged
-        Dim y As String = zz3.Text
-        Select Case y
+        Select Case zz3.Text
             Case "0"
                 zz4.Focus()
             Case "1"
@@ -357,8 +347,7 @@ Partial Public Class main
     ''' zz4 hands focus to vv0, joining the zz boxes to the vv boxes.
     ''' </summary>
     Private Sub z4_TextChanged(sender As Object, e As EventArgs) Handles zz4.TextChanged
-        Dim y As String = zz4.Text
-        Select Case y
+        Select Case zz4.Text
             Case "0"
                 vv0.Focus()
             Case "1"
@@ -389,8 +378,7 @@ Partial Public Class main
         End Select
     End Sub
     Private Sub v0_TextChanged(sender As Object, e As EventArgs) Handles vv0.TextChanged
-        Dim y As String = vv0.Text
-        Select Case y
+        Select Case vv0.Text
             Case "0"
                 vv1.Focus()
             Case "1"
@@ -425,8 +413,7 @@ Partial Public Class main
     ''' vv1 moves focus to vv2, the last box declared in the chain.
     ''' </summary>
     Private Sub v1_TextChanged(sender As Object, e As EventArgs) Handles vv1.TextChanged
-        Dim y As String = vv1.Text
-        Select Case y
+        Select Case vv1.Text
             Case "0"
                 vv2.Focus()
             Case "1"

@@ -25,9 +25,7 @@ Partial Public Class main
     ''' shows the message and empties the box.
     ''' </summary>
     Private Sub v2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vv2.TextChanged
-        Dim ch As String
-        ch = vv2.Text
-        Select Case ch
+        Select Case vv2.Text
             Case "0"
                 vv3.Focus()
             Case "1"
@@ -64,9 +62,7 @@ Partial Public Class main
     ''' Same rule as vv2, but a digit moves focus to vv4.
     ''' </summary>
     Private Sub v3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vv3.TextChanged
-        Dim ch As String
-        ch = vv3.Text
-        Select Case ch
+        Select Case vv3.Text
             Case "0"
                 vv4.Focus()
             Case "1"
@@ -102,9 +98,7 @@ Partial Public Class main
     ''' </summary>
     Private Sub v4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vv4.TextChanged
 
-        Dim ch As String
-        ch = vv4.Text
-        Select Case ch
+        Select Case vv4.Text
             Case "0"
 
             Case "1"
