@@ -8,7 +8,7 @@ Partial Public Class main
 
     ''' <summary>
     ''' For each of the 84 steps of a swap, which of the ten key sums picks the item: the same order
-    ''' as dec() (idx1..idx10, idx11..idx20 and one..ten).
+    ''' in which dec() uses its idx1..idx10.
     ''' </summary>
     Private Const KeyOrder As String = "012345678901234567890123456" & "012345678901234567890123456" & "789" & "012345678901234567890123456"
 

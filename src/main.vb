@@ -2,7 +2,6 @@ Partial Public Class main
     Inherits Form
 
     Sub dec()
-        Dim one, two, three, four, five, six, seven, eight, nin, ten As Integer
         Dim stepText As String
 
         Dim idx1 As Integer = Val(xx2.Text) + Val(xx3.Text) + Val(xx4.Text)
@@ -15,28 +14,6 @@ Partial Public Class main
         Dim idx8 As Integer = Val(xx2.Text) + Val(xx5.Text)
         Dim idx9 As Integer = Val(zz2.Text) + Val(vv3.Text)
         Dim idx10 As Integer = Val(vv2.Text) + Val(zz3.Text)
-
-        Dim idx11 As Integer = Val(xx2.Text) + Val(xx3.Text) + Val(xx4.Text)
-        Dim idx12 As Integer = Val(xx5.Text) + Val(zz0.Text) + Val(zz1.Text)
-        Dim idx13 As Integer = Val(zz2.Text) + Val(zz3.Text)
-        Dim idx14 As Integer = Val(zz4.Text) + Val(vv0.Text)
-        Dim idx15 As Integer = Val(vv1.Text) + Val(vv2.Text)
-        Dim idx16 As Integer = Val(vv3.Text) + Val(vv4.Text)
-        Dim idx17 As Integer = Val(vv4.Text) + Val(vv2.Text)
-        Dim idx18 As Integer = Val(xx2.Text) + Val(xx5.Text)
-        Dim idx19 As Integer = Val(zz2.Text) + Val(vv3.Text)
-        Dim idx20 As Integer = Val(vv2.Text) + Val(zz3.Text)
-
-        one = Val(xx2.Text) + Val(xx3.Text) + Val(xx4.Text)
-        two = Val(xx5.Text) + Val(zz0.Text) + Val(zz1.Text)
-        three = Val(zz2.Text) + Val(zz3.Text)
-        four = Val(zz4.Text) + Val(vv0.Text)
-        five = Val(vv1.Text) + Val(vv2.Text)
-        six = Val(vv3.Text) + Val(vv4.Text)
-        seven = Val(vv4.Text) + Val(vv2.Text)
-        eight = Val(xx2.Text) + Val(xx5.Text)
-        nin = Val(zz2.Text) + Val(vv3.Text)
-        ten = Val(vv2.Text) + Val(zz3.Text)
 
         On Error GoTo A
         stepText = Val(dprotxt.Text)
@@ -92,56 +69,56 @@ Partial Public Class main
                 maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx10)).ToString, ListBox3.Items(9).ToString)
                 ListBox4.Items.RemoveAt(Val(idx10))
             Case "10"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx11)).ToString, ListBox3.Items(10).ToString)
-                ListBox4.Items.RemoveAt(Val(idx11))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx1)).ToString, ListBox3.Items(10).ToString)
+                ListBox4.Items.RemoveAt(Val(idx1))
             Case "11"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx12)).ToString, ListBox3.Items(11).ToString)
-                ListBox4.Items.RemoveAt(Val(idx12))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx2)).ToString, ListBox3.Items(11).ToString)
+                ListBox4.Items.RemoveAt(Val(idx2))
             Case "12"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx13)).ToString, ListBox3.Items(12).ToString)
-                ListBox4.Items.RemoveAt(Val(idx13))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx3)).ToString, ListBox3.Items(12).ToString)
+                ListBox4.Items.RemoveAt(Val(idx3))
             Case "13"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx14)).ToString, ListBox3.Items(13).ToString)
-                ListBox4.Items.RemoveAt(Val(idx14))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx4)).ToString, ListBox3.Items(13).ToString)
+                ListBox4.Items.RemoveAt(Val(idx4))
             Case "14"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx15)).ToString, ListBox3.Items(14).ToString)
-                ListBox4.Items.RemoveAt(Val(idx15))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx5)).ToString, ListBox3.Items(14).ToString)
+                ListBox4.Items.RemoveAt(Val(idx5))
             Case "15"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx16)).ToString, ListBox3.Items(15).ToString)
-                ListBox4.Items.RemoveAt(Val(idx16))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx6)).ToString, ListBox3.Items(15).ToString)
+                ListBox4.Items.RemoveAt(Val(idx6))
             Case "16"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx17)).ToString, ListBox3.Items(16).ToString)
-                ListBox4.Items.RemoveAt(Val(idx17))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx7)).ToString, ListBox3.Items(16).ToString)
+                ListBox4.Items.RemoveAt(Val(idx7))
             Case "17"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx18)).ToString, ListBox3.Items(17).ToString)
-                ListBox4.Items.RemoveAt(Val(idx18))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx8)).ToString, ListBox3.Items(17).ToString)
+                ListBox4.Items.RemoveAt(Val(idx8))
             Case "18"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx19)).ToString, ListBox3.Items(18).ToString)
-                ListBox4.Items.RemoveAt(Val(idx19))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx9)).ToString, ListBox3.Items(18).ToString)
+                ListBox4.Items.RemoveAt(Val(idx9))
             Case "19"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx20)).ToString, ListBox3.Items(19).ToString)
-                ListBox4.Items.RemoveAt(Val(idx20))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx10)).ToString, ListBox3.Items(19).ToString)
+                ListBox4.Items.RemoveAt(Val(idx10))
             Case "20"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(one)).ToString, ListBox3.Items(20).ToString)
-                ListBox4.Items.RemoveAt(Val(one))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx1)).ToString, ListBox3.Items(20).ToString)
+                ListBox4.Items.RemoveAt(Val(idx1))
             Case "21"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(two)).ToString, ListBox3.Items(21).ToString)
-                ListBox4.Items.RemoveAt(Val(two))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx2)).ToString, ListBox3.Items(21).ToString)
+                ListBox4.Items.RemoveAt(Val(idx2))
             Case "22"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(three)).ToString, ListBox3.Items(22).ToString)
-                ListBox4.Items.RemoveAt(Val(three))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx3)).ToString, ListBox3.Items(22).ToString)
+                ListBox4.Items.RemoveAt(Val(idx3))
             Case "23"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(four)).ToString, ListBox3.Items(23).ToString)
-                ListBox4.Items.RemoveAt(Val(four))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx4)).ToString, ListBox3.Items(23).ToString)
+                ListBox4.Items.RemoveAt(Val(idx4))
             Case "24"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(five)).ToString, ListBox3.Items(24).ToString)
-                ListBox4.Items.RemoveAt(Val(five))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx5)).ToString, ListBox3.Items(24).ToString)
+                ListBox4.Items.RemoveAt(Val(idx5))
             Case "25"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(six)).ToString, ListBox3.Items(25).ToString)
-                ListBox4.Items.RemoveAt(Val(six))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx6)).ToString, ListBox3.Items(25).ToString)
+                ListBox4.Items.RemoveAt(Val(idx6))
             Case "26"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(seven)).ToString, ListBox3.Items(26).ToString)
-                ListBox4.Items.RemoveAt(Val(seven))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx7)).ToString, ListBox3.Items(26).ToString)
+                ListBox4.Items.RemoveAt(Val(idx7))
             Case "27"
                 maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx1)).ToString, ListBox3.Items(27).ToString)
                 ListBox4.Items.RemoveAt(Val(idx1))
@@ -173,65 +150,65 @@ Partial Public Class main
                 maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx10)).ToString, ListBox3.Items(36).ToString)
                 ListBox4.Items.RemoveAt(Val(idx10))
             Case "37"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx11)).ToString, ListBox3.Items(37).ToString)
-                ListBox4.Items.RemoveAt(Val(idx11))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx1)).ToString, ListBox3.Items(37).ToString)
+                ListBox4.Items.RemoveAt(Val(idx1))
             Case "38"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx12)).ToString, ListBox3.Items(38).ToString)
-                ListBox4.Items.RemoveAt(Val(idx12))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx2)).ToString, ListBox3.Items(38).ToString)
+                ListBox4.Items.RemoveAt(Val(idx2))
             Case "39"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx13)).ToString, ListBox3.Items(39).ToString)
-                ListBox4.Items.RemoveAt(Val(idx13))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx3)).ToString, ListBox3.Items(39).ToString)
+                ListBox4.Items.RemoveAt(Val(idx3))
             Case "40"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx14)).ToString, ListBox3.Items(40).ToString)
-                ListBox4.Items.RemoveAt(Val(idx14))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx4)).ToString, ListBox3.Items(40).ToString)
+                ListBox4.Items.RemoveAt(Val(idx4))
             Case "41"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx15)).ToString, ListBox3.Items(41).ToString)
-                ListBox4.Items.RemoveAt(Val(idx15))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx5)).ToString, ListBox3.Items(41).ToString)
+                ListBox4.Items.RemoveAt(Val(idx5))
             Case "42"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx16)).ToString, ListBox3.Items(42).ToString)
-                ListBox4.Items.RemoveAt(Val(idx16))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx6)).ToString, ListBox3.Items(42).ToString)
+                ListBox4.Items.RemoveAt(Val(idx6))
             Case "43"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx17)).ToString, ListBox3.Items(43).ToString)
-                ListBox4.Items.RemoveAt(Val(idx17))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx7)).ToString, ListBox3.Items(43).ToString)
+                ListBox4.Items.RemoveAt(Val(idx7))
             Case "44"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx18)).ToString, ListBox3.Items(44).ToString)
-                ListBox4.Items.RemoveAt(Val(idx18))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx8)).ToString, ListBox3.Items(44).ToString)
+                ListBox4.Items.RemoveAt(Val(idx8))
             Case "45"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx19)).ToString, ListBox3.Items(45).ToString)
-                ListBox4.Items.RemoveAt(Val(idx19))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx9)).ToString, ListBox3.Items(45).ToString)
+                ListBox4.Items.RemoveAt(Val(idx9))
             Case "46"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx20)).ToString, ListBox3.Items(46).ToString)
-                ListBox4.Items.RemoveAt(Val(idx20))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx10)).ToString, ListBox3.Items(46).ToString)
+                ListBox4.Items.RemoveAt(Val(idx10))
             Case "47"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(one)).ToString, ListBox3.Items(47).ToString)
-                ListBox4.Items.RemoveAt(Val(one))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx1)).ToString, ListBox3.Items(47).ToString)
+                ListBox4.Items.RemoveAt(Val(idx1))
             Case "48"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(two)).ToString, ListBox3.Items(48).ToString)
-                ListBox4.Items.RemoveAt(Val(two))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx2)).ToString, ListBox3.Items(48).ToString)
+                ListBox4.Items.RemoveAt(Val(idx2))
             Case "49"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(three)).ToString, ListBox3.Items(49).ToString)
-                ListBox4.Items.RemoveAt(Val(three))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx3)).ToString, ListBox3.Items(49).ToString)
+                ListBox4.Items.RemoveAt(Val(idx3))
             Case "50"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(four)).ToString, ListBox3.Items(50).ToString)
-                ListBox4.Items.RemoveAt(Val(four))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx4)).ToString, ListBox3.Items(50).ToString)
+                ListBox4.Items.RemoveAt(Val(idx4))
             Case "51"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(five)).ToString, ListBox3.Items(51).ToString)
-                ListBox4.Items.RemoveAt(Val(five))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx5)).ToString, ListBox3.Items(51).ToString)
+                ListBox4.Items.RemoveAt(Val(idx5))
             Case "52"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(six)).ToString, ListBox3.Items(52).ToString)
-                ListBox4.Items.RemoveAt(Val(six))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx6)).ToString, ListBox3.Items(52).ToString)
+                ListBox4.Items.RemoveAt(Val(idx6))
             Case "53"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(seven)).ToString, ListBox3.Items(53).ToString)
-                ListBox4.Items.RemoveAt(Val(seven))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx7)).ToString, ListBox3.Items(53).ToString)
+                ListBox4.Items.RemoveAt(Val(idx7))
             Case "54"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(eight)).ToString, ListBox3.Items(54).ToString)
-                ListBox4.Items.RemoveAt(Val(eight))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx8)).ToString, ListBox3.Items(54).ToString)
+                ListBox4.Items.RemoveAt(Val(idx8))
             Case "55"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(nin)).ToString, ListBox3.Items(55).ToString)
-                ListBox4.Items.RemoveAt(Val(nin))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx9)).ToString, ListBox3.Items(55).ToString)
+                ListBox4.Items.RemoveAt(Val(idx9))
             Case "56"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(ten)).ToString, ListBox3.Items(56).ToString)
-                ListBox4.Items.RemoveAt(Val(ten))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx10)).ToString, ListBox3.Items(56).ToString)
+                ListBox4.Items.RemoveAt(Val(idx10))
             Case "57"
                 maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx1)).ToString, ListBox3.Items(57).ToString)
                 ListBox4.Items.RemoveAt(Val(idx1))
@@ -263,57 +240,57 @@ Partial Public Class main
                 maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx10)).ToString, ListBox3.Items(66).ToString)
                 ListBox4.Items.RemoveAt(Val(idx10))
             Case "67"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx11)).ToString, ListBox3.Items(67).ToString)
-                ListBox4.Items.RemoveAt(Val(idx11))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx1)).ToString, ListBox3.Items(67).ToString)
+                ListBox4.Items.RemoveAt(Val(idx1))
             Case "68"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx12)).ToString, ListBox3.Items(68).ToString)
-                ListBox4.Items.RemoveAt(Val(idx12))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx2)).ToString, ListBox3.Items(68).ToString)
+                ListBox4.Items.RemoveAt(Val(idx2))
             Case "69"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx13)).ToString, ListBox3.Items(69).ToString)
-                ListBox4.Items.RemoveAt(Val(idx13))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx3)).ToString, ListBox3.Items(69).ToString)
+                ListBox4.Items.RemoveAt(Val(idx3))
             Case "70"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx14)).ToString, ListBox3.Items(70).ToString)
-                ListBox4.Items.RemoveAt(Val(idx14))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx4)).ToString, ListBox3.Items(70).ToString)
+                ListBox4.Items.RemoveAt(Val(idx4))
             Case "71"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx15)).ToString, ListBox3.Items(71).ToString)
-                ListBox4.Items.RemoveAt(Val(idx15))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx5)).ToString, ListBox3.Items(71).ToString)
+                ListBox4.Items.RemoveAt(Val(idx5))
 
             Case "72"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx16)).ToString, ListBox3.Items(72).ToString)
-                ListBox4.Items.RemoveAt(Val(idx16))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx6)).ToString, ListBox3.Items(72).ToString)
+                ListBox4.Items.RemoveAt(Val(idx6))
             Case "73"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx17)).ToString, ListBox3.Items(73).ToString)
-                ListBox4.Items.RemoveAt(Val(idx17))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx7)).ToString, ListBox3.Items(73).ToString)
+                ListBox4.Items.RemoveAt(Val(idx7))
             Case "74"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx18)).ToString, ListBox3.Items(74).ToString)
-                ListBox4.Items.RemoveAt(Val(idx18))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx8)).ToString, ListBox3.Items(74).ToString)
+                ListBox4.Items.RemoveAt(Val(idx8))
             Case "75"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx19)).ToString, ListBox3.Items(75).ToString)
-                ListBox4.Items.RemoveAt(Val(idx19))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx9)).ToString, ListBox3.Items(75).ToString)
+                ListBox4.Items.RemoveAt(Val(idx9))
             Case "76"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx20)).ToString, ListBox3.Items(76).ToString)
-                ListBox4.Items.RemoveAt(Val(idx20))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx10)).ToString, ListBox3.Items(76).ToString)
+                ListBox4.Items.RemoveAt(Val(idx10))
             Case "77"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(one)).ToString, ListBox3.Items(77).ToString)
-                ListBox4.Items.RemoveAt(Val(one))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx1)).ToString, ListBox3.Items(77).ToString)
+                ListBox4.Items.RemoveAt(Val(idx1))
             Case "78"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(two)).ToString, ListBox3.Items(78).ToString)
-                ListBox4.Items.RemoveAt(Val(two))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx2)).ToString, ListBox3.Items(78).ToString)
+                ListBox4.Items.RemoveAt(Val(idx2))
             Case "79"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(three)).ToString, ListBox3.Items(79).ToString)
-                ListBox4.Items.RemoveAt(Val(three))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx3)).ToString, ListBox3.Items(79).ToString)
+                ListBox4.Items.RemoveAt(Val(idx3))
             Case "80"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(four)).ToString, ListBox3.Items(80).ToString)
-                ListBox4.Items.RemoveAt(Val(four))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx4)).ToString, ListBox3.Items(80).ToString)
+                ListBox4.Items.RemoveAt(Val(idx4))
             Case "81"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(five)).ToString, ListBox3.Items(81).ToString)
-                ListBox4.Items.RemoveAt(Val(five))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx5)).ToString, ListBox3.Items(81).ToString)
+                ListBox4.Items.RemoveAt(Val(idx5))
             Case "82"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(six)).ToString, ListBox3.Items(82).ToString)
-                ListBox4.Items.RemoveAt(Val(six))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx6)).ToString, ListBox3.Items(82).ToString)
+                ListBox4.Items.RemoveAt(Val(idx6))
             Case "83"
-                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(seven)).ToString, ListBox3.Items(83).ToString)
-                ListBox4.Items.RemoveAt(Val(seven))
+                maintxt.Text = brinono(maintxt.Text, ListBox4.Items(Val(idx7)).ToString, ListBox3.Items(83).ToString)
+                ListBox4.Items.RemoveAt(Val(idx7))
             Case "84"
                 detim.Interval = 1000
                 ProgressBar1.Minimum = 84
@@ -360,56 +337,56 @@ Partial Public Class main
                 maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx10)).ToString, ListBox1.Items(9).ToString)
                 ListBox2.Items.RemoveAt(Val(idx10))
             Case "100"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx11)).ToString, ListBox1.Items(10).ToString)
-                ListBox2.Items.RemoveAt(Val(idx11))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx1)).ToString, ListBox1.Items(10).ToString)
+                ListBox2.Items.RemoveAt(Val(idx1))
             Case "101"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx12)).ToString, ListBox1.Items(11).ToString)
-                ListBox2.Items.RemoveAt(Val(idx12))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx2)).ToString, ListBox1.Items(11).ToString)
+                ListBox2.Items.RemoveAt(Val(idx2))
             Case "102"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx13)).ToString, ListBox1.Items(12).ToString)
-                ListBox2.Items.RemoveAt(Val(idx13))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx3)).ToString, ListBox1.Items(12).ToString)
+                ListBox2.Items.RemoveAt(Val(idx3))
             Case "103"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx14)).ToString, ListBox1.Items(13).ToString)
-                ListBox2.Items.RemoveAt(Val(idx14))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx4)).ToString, ListBox1.Items(13).ToString)
+                ListBox2.Items.RemoveAt(Val(idx4))
             Case "104"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx15)).ToString, ListBox1.Items(14).ToString)
-                ListBox2.Items.RemoveAt(Val(idx15))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx5)).ToString, ListBox1.Items(14).ToString)
+                ListBox2.Items.RemoveAt(Val(idx5))
             Case "105"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx16)).ToString, ListBox1.Items(15).ToString)
-                ListBox2.Items.RemoveAt(Val(idx16))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx6)).ToString, ListBox1.Items(15).ToString)
+                ListBox2.Items.RemoveAt(Val(idx6))
             Case "106"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx17)).ToString, ListBox1.Items(16).ToString)
-                ListBox2.Items.RemoveAt(Val(idx17))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx7)).ToString, ListBox1.Items(16).ToString)
+                ListBox2.Items.RemoveAt(Val(idx7))
             Case "107"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx18)).ToString, ListBox1.Items(17).ToString)
-                ListBox2.Items.RemoveAt(Val(idx18))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx8)).ToString, ListBox1.Items(17).ToString)
+                ListBox2.Items.RemoveAt(Val(idx8))
             Case "108"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx19)).ToString, ListBox1.Items(18).ToString)
-                ListBox2.Items.RemoveAt(Val(idx19))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx9)).ToString, ListBox1.Items(18).ToString)
+                ListBox2.Items.RemoveAt(Val(idx9))
             Case "109"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx20)).ToString, ListBox1.Items(19).ToString)
-                ListBox2.Items.RemoveAt(Val(idx20))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx10)).ToString, ListBox1.Items(19).ToString)
+                ListBox2.Items.RemoveAt(Val(idx10))
             Case "110"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(one)).ToString, ListBox1.Items(20).ToString)
-                ListBox2.Items.RemoveAt(Val(one))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx1)).ToString, ListBox1.Items(20).ToString)
+                ListBox2.Items.RemoveAt(Val(idx1))
             Case "111"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(two)).ToString, ListBox1.Items(21).ToString)
-                ListBox2.Items.RemoveAt(Val(two))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx2)).ToString, ListBox1.Items(21).ToString)
+                ListBox2.Items.RemoveAt(Val(idx2))
             Case "112"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(three)).ToString, ListBox1.Items(22).ToString)
-                ListBox2.Items.RemoveAt(Val(three))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx3)).ToString, ListBox1.Items(22).ToString)
+                ListBox2.Items.RemoveAt(Val(idx3))
             Case "113"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(four)).ToString, ListBox1.Items(23).ToString)
-                ListBox2.Items.RemoveAt(Val(four))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx4)).ToString, ListBox1.Items(23).ToString)
+                ListBox2.Items.RemoveAt(Val(idx4))
             Case "114"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(five)).ToString, ListBox1.Items(24).ToString)
-                ListBox2.Items.RemoveAt(Val(five))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx5)).ToString, ListBox1.Items(24).ToString)
+                ListBox2.Items.RemoveAt(Val(idx5))
             Case "115"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(six)).ToString, ListBox1.Items(25).ToString)
-                ListBox2.Items.RemoveAt(Val(six))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx6)).ToString, ListBox1.Items(25).ToString)
+                ListBox2.Items.RemoveAt(Val(idx6))
             Case "116"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(seven)).ToString, ListBox1.Items(26).ToString)
-                ListBox2.Items.RemoveAt(Val(seven))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx7)).ToString, ListBox1.Items(26).ToString)
+                ListBox2.Items.RemoveAt(Val(idx7))
             Case "117"
                 maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx1)).ToString, ListBox1.Items(27).ToString)
                 ListBox2.Items.RemoveAt(Val(idx1))
@@ -441,65 +418,65 @@ Partial Public Class main
                 maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx10)).ToString, ListBox1.Items(36).ToString)
                 ListBox2.Items.RemoveAt(Val(idx10))
             Case "127"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx11)).ToString, ListBox1.Items(37).ToString)
-                ListBox2.Items.RemoveAt(Val(idx11))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx1)).ToString, ListBox1.Items(37).ToString)
+                ListBox2.Items.RemoveAt(Val(idx1))
             Case "128"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx12)).ToString, ListBox1.Items(38).ToString)
-                ListBox2.Items.RemoveAt(Val(idx12))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx2)).ToString, ListBox1.Items(38).ToString)
+                ListBox2.Items.RemoveAt(Val(idx2))
             Case "129"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx13)).ToString, ListBox1.Items(39).ToString)
-                ListBox2.Items.RemoveAt(Val(idx13))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx3)).ToString, ListBox1.Items(39).ToString)
+                ListBox2.Items.RemoveAt(Val(idx3))
             Case "130"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx14)).ToString, ListBox1.Items(40).ToString)
-                ListBox2.Items.RemoveAt(Val(idx14))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx4)).ToString, ListBox1.Items(40).ToString)
+                ListBox2.Items.RemoveAt(Val(idx4))
             Case "131"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx15)).ToString, ListBox1.Items(41).ToString)
-                ListBox2.Items.RemoveAt(Val(idx15))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx5)).ToString, ListBox1.Items(41).ToString)
+                ListBox2.Items.RemoveAt(Val(idx5))
             Case "132"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx16)).ToString, ListBox1.Items(42).ToString)
-                ListBox2.Items.RemoveAt(Val(idx16))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx6)).ToString, ListBox1.Items(42).ToString)
+                ListBox2.Items.RemoveAt(Val(idx6))
             Case "133"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx17)).ToString, ListBox1.Items(43).ToString)
-                ListBox2.Items.RemoveAt(Val(idx17))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx7)).ToString, ListBox1.Items(43).ToString)
+                ListBox2.Items.RemoveAt(Val(idx7))
             Case "134"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx18)).ToString, ListBox1.Items(44).ToString)
-                ListBox2.Items.RemoveAt(Val(idx18))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx8)).ToString, ListBox1.Items(44).ToString)
+                ListBox2.Items.RemoveAt(Val(idx8))
             Case "135"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx19)).ToString, ListBox1.Items(45).ToString)
-                ListBox2.Items.RemoveAt(Val(idx19))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx9)).ToString, ListBox1.Items(45).ToString)
+                ListBox2.Items.RemoveAt(Val(idx9))
             Case "136"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx20)).ToString, ListBox1.Items(46).ToString)
-                ListBox2.Items.RemoveAt(Val(idx20))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx10)).ToString, ListBox1.Items(46).ToString)
+                ListBox2.Items.RemoveAt(Val(idx10))
             Case "137"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(one)).ToString, ListBox1.Items(47).ToString)
-                ListBox2.Items.RemoveAt(Val(one))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx1)).ToString, ListBox1.Items(47).ToString)
+                ListBox2.Items.RemoveAt(Val(idx1))
             Case "138"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(two)).ToString, ListBox1.Items(48).ToString)
-                ListBox2.Items.RemoveAt(Val(two))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx2)).ToString, ListBox1.Items(48).ToString)
+                ListBox2.Items.RemoveAt(Val(idx2))
             Case "139"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(three)).ToString, ListBox1.Items(49).ToString)
-                ListBox2.Items.RemoveAt(Val(three))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx3)).ToString, ListBox1.Items(49).ToString)
+                ListBox2.Items.RemoveAt(Val(idx3))
             Case "140"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(four)).ToString, ListBox1.Items(50).ToString)
-                ListBox2.Items.RemoveAt(Val(four))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx4)).ToString, ListBox1.Items(50).ToString)
+                ListBox2.Items.RemoveAt(Val(idx4))
             Case "141"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(five)).ToString, ListBox1.Items(51).ToString)
-                ListBox2.Items.RemoveAt(Val(five))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx5)).ToString, ListBox1.Items(51).ToString)
+                ListBox2.Items.RemoveAt(Val(idx5))
             Case "142"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(six)).ToString, ListBox1.Items(52).ToString)
-                ListBox2.Items.RemoveAt(Val(six))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx6)).ToString, ListBox1.Items(52).ToString)
+                ListBox2.Items.RemoveAt(Val(idx6))
             Case "143"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(seven)).ToString, ListBox1.Items(53).ToString)
-                ListBox2.Items.RemoveAt(Val(seven))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx7)).ToString, ListBox1.Items(53).ToString)
+                ListBox2.Items.RemoveAt(Val(idx7))
             Case "144"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(eight)).ToString, ListBox1.Items(54).ToString)
-                ListBox2.Items.RemoveAt(Val(eight))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx8)).ToString, ListBox1.Items(54).ToString)
+                ListBox2.Items.RemoveAt(Val(idx8))
             Case "145"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(nin)).ToString, ListBox1.Items(55).ToString)
-                ListBox2.Items.RemoveAt(Val(nin))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx9)).ToString, ListBox1.Items(55).ToString)
+                ListBox2.Items.RemoveAt(Val(idx9))
             Case "146"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(ten)).ToString, ListBox1.Items(56).ToString)
-                ListBox2.Items.RemoveAt(Val(ten))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx10)).ToString, ListBox1.Items(56).ToString)
+                ListBox2.Items.RemoveAt(Val(idx10))
             Case "147"
                 maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx1)).ToString, ListBox1.Items(57).ToString)
                 ListBox2.Items.RemoveAt(Val(idx1))
@@ -531,56 +508,56 @@ Partial Public Class main
                 maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx10)).ToString, ListBox1.Items(66).ToString)
                 ListBox2.Items.RemoveAt(Val(idx10))
             Case "157"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx11)).ToString, ListBox1.Items(67).ToString)
-                ListBox2.Items.RemoveAt(Val(idx11))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx1)).ToString, ListBox1.Items(67).ToString)
+                ListBox2.Items.RemoveAt(Val(idx1))
             Case "158"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx12)).ToString, ListBox1.Items(68).ToString)
-                ListBox2.Items.RemoveAt(Val(idx12))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx2)).ToString, ListBox1.Items(68).ToString)
+                ListBox2.Items.RemoveAt(Val(idx2))
             Case "159"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx13)).ToString, ListBox1.Items(69).ToString)
-                ListBox2.Items.RemoveAt(Val(idx13))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx3)).ToString, ListBox1.Items(69).ToString)
+                ListBox2.Items.RemoveAt(Val(idx3))
             Case "160"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx14)).ToString, ListBox1.Items(70).ToString)
-                ListBox2.Items.RemoveAt(Val(idx14))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx4)).ToString, ListBox1.Items(70).ToString)
+                ListBox2.Items.RemoveAt(Val(idx4))
             Case "161"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx15)).ToString, ListBox1.Items(71).ToString)
-                ListBox2.Items.RemoveAt(Val(idx15))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx5)).ToString, ListBox1.Items(71).ToString)
+                ListBox2.Items.RemoveAt(Val(idx5))
             Case "162"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx16)).ToString, ListBox1.Items(72).ToString)
-                ListBox2.Items.RemoveAt(Val(idx16))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx6)).ToString, ListBox1.Items(72).ToString)
+                ListBox2.Items.RemoveAt(Val(idx6))
             Case "163"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx17)).ToString, ListBox1.Items(73).ToString)
-                ListBox2.Items.RemoveAt(Val(idx17))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx7)).ToString, ListBox1.Items(73).ToString)
+                ListBox2.Items.RemoveAt(Val(idx7))
             Case "164"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx18)).ToString, ListBox1.Items(74).ToString)
-                ListBox2.Items.RemoveAt(Val(idx18))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx8)).ToString, ListBox1.Items(74).ToString)
+                ListBox2.Items.RemoveAt(Val(idx8))
             Case "165"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx19)).ToString, ListBox1.Items(75).ToString)
-                ListBox2.Items.RemoveAt(Val(idx19))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx9)).ToString, ListBox1.Items(75).ToString)
+                ListBox2.Items.RemoveAt(Val(idx9))
             Case "166"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx20)).ToString, ListBox1.Items(76).ToString)
-                ListBox2.Items.RemoveAt(Val(idx20))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx10)).ToString, ListBox1.Items(76).ToString)
+                ListBox2.Items.RemoveAt(Val(idx10))
             Case "167"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(one)).ToString, ListBox1.Items(77).ToString)
-                ListBox2.Items.RemoveAt(Val(one))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx1)).ToString, ListBox1.Items(77).ToString)
+                ListBox2.Items.RemoveAt(Val(idx1))
             Case "168"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(two)).ToString, ListBox1.Items(78).ToString)
-                ListBox2.Items.RemoveAt(Val(two))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx2)).ToString, ListBox1.Items(78).ToString)
+                ListBox2.Items.RemoveAt(Val(idx2))
             Case "169"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(three)).ToString, ListBox1.Items(79).ToString)
-                ListBox2.Items.RemoveAt(Val(three))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx3)).ToString, ListBox1.Items(79).ToString)
+                ListBox2.Items.RemoveAt(Val(idx3))
             Case "170"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(four)).ToString, ListBox1.Items(80).ToString)
-                ListBox2.Items.RemoveAt(Val(four))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx4)).ToString, ListBox1.Items(80).ToString)
+                ListBox2.Items.RemoveAt(Val(idx4))
             Case "171"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(five)).ToString, ListBox1.Items(81).ToString)
-                ListBox2.Items.RemoveAt(Val(five))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx5)).ToString, ListBox1.Items(81).ToString)
+                ListBox2.Items.RemoveAt(Val(idx5))
             Case "172"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(six)).ToString, ListBox1.Items(82).ToString)
-                ListBox2.Items.RemoveAt(Val(six))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx6)).ToString, ListBox1.Items(82).ToString)
+                ListBox2.Items.RemoveAt(Val(idx6))
             Case "173"
-                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(seven)).ToString, ListBox1.Items(83).ToString)
-                ListBox2.Items.RemoveAt(Val(seven))
+                maintxt.Text = brinono(maintxt.Text, ListBox2.Items(Val(idx7)).ToString, ListBox1.Items(83).ToString)
+                ListBox2.Items.RemoveAt(Val(idx7))
 
 
             Case "174"
